@@ -472,8 +472,8 @@ Public Class Form1
             'do nothing / leave as is
         End If
         ' The adjustment text is joined with no separator: "cat.jpg" with suffix "thumb" is
-        ' written as "<output folder>\catthumb.jpeg".
-        bmpFile = dir & "\" & bmpFile
+        ' written as "catthumb.jpeg" inside the output folder, joined with the platform's separator.
+        bmpFile = IO.Path.Combine(dir, bmpFile)
         ' The output extension comes from the type, not the source name. ".jpg" and ".jpeg" both
         ' save as ".jpeg", and ".tif" and ".tiff" both save as ".tiff". FILETYPE.NON saves
         ' nothing.
