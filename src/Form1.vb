@@ -374,9 +374,9 @@ Public Class Form1
         If nErr <> 0 Then
             nVal = dfltWidth
         End If
-        ' Examples: "abc" or "" gives 100, "-5" gives 100, "600" gives 512 and "120" stays 120.
-        ' Zero passes through unchanged.
-        If nVal < 0 Then
+        ' Examples: "abc" or "" gives 100, "-5" or "0" gives 100, "600" gives 512 and "120"
+        ' stays 120.
+        If nVal <= 0 Then
             nVal = dfltWidth
         End If
         If nVal > maxWidth Then
@@ -394,7 +394,7 @@ Public Class Form1
         If nErr <> 0 Then
             nVal = dfltHeight
         End If
-        If nVal < 0 Then
+        If nVal <= 0 Then
             nVal = dfltHeight
         End If
         If nVal > maxHeight Then
@@ -566,10 +566,11 @@ Public Class Form1
         If Not Search() Then
         Else
             ' txtNameAdj is enabled only while Suffix or Prefix is selected; radNone disables it.
-            If txtNameAdj.Enabled = True Then
+            ' An empty adjustment keeps the name, as None does.
+            If txtNameAdj.Enabled = True And txtNameAdj.Text <> "" Then
                 Call Convert()
             Else
-                'check if input dir is same as output dir (meaning they used none under name modification)
+                'check if input dir is same as output dir (meaning the names are not modified)
                 If txtInDir.Text <> txtOutDir.Text Then
                     Call Convert()
                 Else

@@ -122,6 +122,10 @@ Public Class JobTests
                              Assert.Equal("100", win.txtWidth.Text)
                              TypeInto(win.txtWidth, "-5")
                              Assert.Equal("100", win.txtWidth.Text)
+                             TypeInto(win.txtWidth, "0")
+                             Assert.Equal("100", win.txtWidth.Text)
+                             TypeInto(win.txtHeight, "0")
+                             Assert.Equal("100", win.txtHeight.Text)
                              TypeInto(win.txtHeight, "600")
                              Assert.Equal("512", win.txtHeight.Text)
                              TypeInto(win.txtWidth, "64")
@@ -151,13 +155,15 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Convert_RefusesWithoutBothFolders_AndWithNoneIntoTheInputFolder()
+    Public Sub Convert_RefusesWithoutBothFolders_AndUnchangedNamesIntoTheInputFolder()
         Dim inputs = Directory.GetFiles(inDir)
         RunProgram(True, Sub(win)
                              ChooseFolder(win.btnInDir, inDir, True)
                              Assert.EndsWith(": Please choose an Input Directory AND Output Directory...", MessageOf(win.btnConvert))
 
                              ChooseFolder(win.btnOutDir, inDir, True)
+                             win.txtNameAdj.Text = ""
+                             Assert.StartsWith("Conversion Blocked by All Thumbs: When selecting the same Folder/Directory", MessageOf(win.btnConvert))
                              win.radNone.Checked = True
                              Assert.StartsWith("Conversion Blocked by All Thumbs: When selecting the same Folder/Directory", MessageOf(win.btnConvert))
                          End Sub)
