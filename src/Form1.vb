@@ -118,7 +118,7 @@ Public Class Form1
             Return FILETYPE.BMP
         ElseIf GifExt(fName) Then
             Return FILETYPE.GIF
-        ElseIf TifExt((fName)) Then
+        ElseIf TifExt(fName) Then
             Return FILETYPE.TIF
         Else
             Return FILETYPE.NON
@@ -444,10 +444,9 @@ Public Class Form1
     Private Sub RemoveExt(ByRef entry As String)
         Dim extLength As Integer
         Dim resp As String = String.Empty
-        Dim str_length As Integer = entry.Length
         extLength = 1
         ' Cuts at the last dot only: "cat.jpg" becomes "cat" and "a.b.png" becomes "a.b".
-        For pos As Integer = str_length - 1 To 0 Step -1
+        For pos As Integer = entry.Length - 1 To 0 Step -1
             resp = entry.Substring(pos, 1)
 
             If resp = "." Then
