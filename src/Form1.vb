@@ -81,30 +81,30 @@ Public Class Form1
     '==========================================================================================
     '///////////////////////           Get Extension Functs              ///////////////////////
     '==========================================================================================
-    Private Function BmpExt(ByVal index As String)
+    Private Function BmpExt(ByVal fName As String)
         ' Matching ignores case, so ".PNG" counts as ".png".
-        Return index.EndsWith(".bmp", True, Globalization.CultureInfo.CurrentCulture)
+        Return fName.EndsWith(".bmp", True, Globalization.CultureInfo.CurrentCulture)
     End Function
-    Private Function GifExt(ByVal index As String)
-        Return index.EndsWith(".gif", True, Globalization.CultureInfo.CurrentCulture)
+    Private Function GifExt(ByVal fName As String)
+        Return fName.EndsWith(".gif", True, Globalization.CultureInfo.CurrentCulture)
     End Function
-    Private Function JpgExt(ByVal index As String)
+    Private Function JpgExt(ByVal fName As String)
         Dim endsWithJpg As Boolean = False
-        If index.EndsWith(".jpg", True, Globalization.CultureInfo.CurrentCulture) Then
+        If fName.EndsWith(".jpg", True, Globalization.CultureInfo.CurrentCulture) Then
             endsWithJpg = True
-        ElseIf index.EndsWith(".jpeg", True, Globalization.CultureInfo.CurrentCulture) Then
+        ElseIf fName.EndsWith(".jpeg", True, Globalization.CultureInfo.CurrentCulture) Then
             endsWithJpg = True
         End If
         Return endsWithJpg
     End Function
-    Private Function PngExt(ByVal index As String)
-        Return index.EndsWith(".png", True, Globalization.CultureInfo.CurrentCulture)
+    Private Function PngExt(ByVal fName As String)
+        Return fName.EndsWith(".png", True, Globalization.CultureInfo.CurrentCulture)
     End Function
-    Private Function TifExt(ByVal index As String)
+    Private Function TifExt(ByVal fName As String)
         Dim endsWithTif As Boolean = False
-        If index.EndsWith(".tif", True, Globalization.CultureInfo.CurrentCulture) Then
+        If fName.EndsWith(".tif", True, Globalization.CultureInfo.CurrentCulture) Then
             endsWithTif = True
-        ElseIf index.EndsWith(".tiff", True, Globalization.CultureInfo.CurrentCulture) Then
+        ElseIf fName.EndsWith(".tiff", True, Globalization.CultureInfo.CurrentCulture) Then
             endsWithTif = True
         End If
         Return endsWithTif
@@ -128,46 +128,46 @@ Public Class Form1
     '==========================================================================================
     '///////////////////////      Get Files from Dir Functions           ///////////////////////
     '==========================================================================================
-    Private Function FileName_Extension(ByVal index As String)
+    Private Function FileName_Extension(ByVal fName As String)
         Dim readyForAdd As Boolean = False
 
         ' All accepts the five supported types. Otherwise a file passes if any checked type
         ' matches it.
         If cbAll.Checked Then
-            If BmpExt(index) Then
+            If BmpExt(fName) Then
                 readyForAdd = True
-            ElseIf GifExt(index) Then
+            ElseIf GifExt(fName) Then
                 readyForAdd = True
-            ElseIf JpgExt(index) Then
+            ElseIf JpgExt(fName) Then
                 readyForAdd = True
-            ElseIf PngExt(index) Then
+            ElseIf PngExt(fName) Then
                 readyForAdd = True
-            ElseIf TifExt(index) Then
+            ElseIf TifExt(fName) Then
                 readyForAdd = True
             End If
         Else
             If cbBmp.Checked = True Then
-                If BmpExt(index) Then
+                If BmpExt(fName) Then
                     readyForAdd = True
                 End If
             End If
             If cbJpg.Checked = True Then
-                If JpgExt(index) Then
+                If JpgExt(fName) Then
                     readyForAdd = True
                 End If
             End If
             If cbPng.Checked = True Then
-                If PngExt(index) Then
+                If PngExt(fName) Then
                     readyForAdd = True
                 End If
             End If
             If cbGif.Checked = True Then
-                If GifExt(index) Then
+                If GifExt(fName) Then
                     readyForAdd = True
                 End If
             End If
             If cbTif.Checked = True Then
-                If TifExt(index) Then
+                If TifExt(fName) Then
                     readyForAdd = True
                 End If
             End If
