@@ -406,10 +406,10 @@ Public Class Form1
     Private Function GetFilename(ByVal str As String)
         Dim nPos As Integer = str.Length - 1
         Dim size As Integer = 0
-        Dim reponse As Boolean = False
+        Dim done As Boolean = False
         Dim CurChar As String = String.Empty
         Dim set_pos_checked As Boolean = False
-        While (Not reponse)
+        While (Not done)
             CurChar = str.Substring(nPos, 1)
             ' Scans back from the last character to the nearest "\" or "/", so "C:\in\cat.jpg"
             ' returns "cat.jpg".
@@ -418,7 +418,7 @@ Public Class Form1
                 If nPos >= str.Length Then
                     set_pos_checked = True
                 End If
-                reponse = True
+                done = True
             Else
                 nPos -= 1
                 size += 1
@@ -426,7 +426,7 @@ Public Class Form1
                 ' with no separator is returned whole.
                 If nPos <= 0 Then
                     size += 1
-                    reponse = True
+                    done = True
                 End If
             End If
         End While
